@@ -366,6 +366,7 @@ Partial Public Class Form_Main
         Me.reg3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.reg3.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.reg3.Location = New System.Drawing.Point(86, 14)
+        Me.reg3.MaxLength = 2
         Me.reg3.Name = "reg3"
         Me.reg3.Size = New System.Drawing.Size(17, 13)
         Me.reg3.TabIndex = 10

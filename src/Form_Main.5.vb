@@ -406,14 +406,14 @@ Partial Public Class Form_Main
 
     Private Sub Toolbar_About_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tool_About.Click
         Form_Help.Visible = True
-        ' The main form stays disabled after this; nothing in this handler enables it again.
+        ' The main form stays disabled until Form_Help closes and enables it again.
         Me.Enabled = False
     End Sub
 
     Private Sub ToolbarUserGuide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tool_EVMUsersGuide.Click
         ' A Nothing string also equals "" in VB, so an unset URL is skipped like an empty one.
-        If Not (Device.GUI_URL = "") Then
-            System.Diagnostics.Process.Start(Device.GUI_URL)
+        If Not (Device.UserGuide_URL = "") Then
+            System.Diagnostics.Process.Start(Device.UserGuide_URL)
         End If
 
     End Sub

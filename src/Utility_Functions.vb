@@ -175,4 +175,25 @@ Module Utility_Functions
         Return ValidIntegerTextEntry(text, min, max, LockToLimits)
 
     End Function
+
+    '----------------------------------------------------------
+    ' Name: ControlArray
+    ' Purpose: Gathers the controls named Prefix & number anywhere below Container into an array
+    '   indexed by that number, of the controls' own type (e.g. TextBox())
+    ' Returns: Array - element n is the control named Prefix & n
+    '   Inputs: Count - how many numbers from Start
+    '----------------------------------------------------------
+    Function ControlArray(ByVal Container As Control, ByVal Prefix As String, ByVal Count As Integer, ByVal Start As Integer) As Array
+        Dim Found As Control
+        Dim Result As Array = Nothing
+
+        For lcv = Start To Start + Count - 1
+            Found = Container.Controls.Find(Prefix & lcv, True)(0)
+            If Result Is Nothing Then Result = Array.CreateInstance(Found.GetType, Start + Count)
+            Result.SetValue(Found, lcv)
+        Next
+
+        Return Result
+
+    End Function
 End Module
