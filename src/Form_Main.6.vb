@@ -262,8 +262,8 @@ Partial Public Class Form_Main
 
         If UpdateControl Then
             ' Takes bits D2 to D0 of the control register. E.g. "01" gives "00000001" and "001",
-            ' which shows as 500kHz. A text shorter than two digits makes Substring throw.
-            Text_Reg = Utility_Functions.HexStringToBinString(Regs_Current(3).Text).Substring(5, 3)
+            ' which shows as 500kHz. A shorter bit string (empty or invalid text) is padded first.
+            Text_Reg = Utility_Functions.HexStringToBinString(Regs_Current(3).Text).PadRight(8, "0"c).Substring(5, 3)
 
             ' Write power management setting
             Status_Fsw.ForeColor = Color.Lime
@@ -295,7 +295,7 @@ Partial Public Class Form_Main
 
         If Text_FaultCh.Substring(0, 1) = "1" Then
             ' Bits D7 and D6 of the control register select the gain that is shown.
-            Status_D1D0 = Utility_Functions.HexStringToBinString(Regs_Current(3).Text).Substring(0, 2)
+            Status_D1D0 = Utility_Functions.HexStringToBinString(Regs_Current(3).Text).PadRight(8, "0"c).Substring(0, 2)
             Select Case Status_D1D0
                 Case "00"
                     Status_Ch1.Text = "Playing @ 20dB"

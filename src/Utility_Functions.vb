@@ -119,14 +119,14 @@ Module Utility_Functions
                                   ) As Boolean
         ' IsNumeric and CInt both accept an "&H" prefix, which ValidHexTextEntry relies on. CInt
         ' rounds fractions to even, so "2.5" gives 2 and "3.5" gives 4. Values beyond the Integer
-        ' range pass IsNumeric but make CInt throw OverflowException.
+        ' range are held at its nearest end first, so they fail the min/max tests below.
         Dim ret As Integer          ' Return value
 
         ' Abort if no number
         If Not IsNumeric(Input) Then Return False
 
         ' Advance to int value
-        ret = CInt(Input)
+        ret = CInt(Math.Min(Math.Max(CDbl(Input), Integer.MinValue), Integer.MaxValue))
 
         ' Test min
         If (ret < min) Then

@@ -63,6 +63,20 @@ Public Class RegisterTests
     End Sub
 
     <Fact>
+    Public Sub ShortOrInvalidControlRegisterDoesNotEndTheProgram()
+        Start("6C 01 00", "6C 02 80", "6C 03 42")
+        Tick()
+        Main.reg3.Text = ""
+        Tick()
+        Assert.Equal("Playing @ 20dB", Main.Status_Ch1.Text)
+
+        Main.reg3.Text = "G1"
+        Main.Button_ReadFaults.PerformClick()
+        Assert.Equal("400kHz", Main.Status_Fsw.Text)
+        Assert.False(Main.IsDisposed)
+    End Sub
+
+    <Fact>
     Public Sub UtilityConversionsAndChecks()
         Assert.Equal("10100101", Utility_Functions.HexStringToBinString("A5"))
         Assert.Equal("0101", Utility_Functions.HexStringToBinString("a5"))
@@ -85,6 +99,9 @@ Public Class RegisterTests
         Entry = "6000"
         Assert.False(Utility_Functions.ValidIntegerTextEntry(Entry, 200, 5000, False))
         Assert.Equal("6000", Entry)
+        Entry = "99999999999"
+        Assert.False(Utility_Functions.ValidIntegerTextEntry(Entry, 200, 5000))
+        Assert.Equal("5000", Entry)
         Entry = "abc"
         Assert.False(Utility_Functions.ValidIntegerTextEntry(Entry, 200, 5000))
 
