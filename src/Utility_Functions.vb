@@ -117,7 +117,7 @@ Module Utility_Functions
                                    ByVal max As Integer, _
                    Optional ByVal LockToLimits As Boolean = True _
                                   ) As Boolean
-        ' IsNumeric and CInt both accept an "&H" prefix, which ValidHexTextEntry relies on. CInt
+        ' IsNumeric and CDbl both accept an "&H" prefix, which ValidHexTextEntry relies on. CInt
         ' rounds fractions to even, so "2.5" gives 2 and "3.5" gives 4. Values beyond the Integer
         ' range are held at its nearest end first, so they fail the min/max tests below.
         Dim ret As Integer          ' Return value
