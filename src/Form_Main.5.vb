@@ -397,7 +397,7 @@ Partial Public Class Form_Main
                 DevAddr = I2C_DevAddr_Slave3
         End Select
         ' Change the label on the screen to match the toolbar
-        LabelDevStatus.Text = "Device Status - " + sender.name.ToString.Substring(7, sender.name.ToString.Length - 7)
+        LabelDevStatus.Text = "Device Status - " + sender.name.ToString.Substring(5, sender.name.ToString.Length - 5)
 
         ' Re/read the values from the registers in the new device now
         ReadI2CRegisters(0, 4)
@@ -568,7 +568,8 @@ Partial Public Class Form_Main
 
     Private Sub Tool_ReadRevisionRegister_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tool_ReadRevisionRegister.Click
         ' Read the Revision Value from Reg 0
-        Call I2cReadByte(0, False)
+        ' A failed read leaves the last access's byte in I2C_Data(0), so it is cleared first.
+        If Not I2cReadByte(0, False) Then I2C_Data(0) = 0
 
         ' The read passes False, so only the title line appears, and only with comments shown.
         Select Case I2C_Data(0)
@@ -588,7 +589,7 @@ Partial Public Class Form_Main
     Private Sub Toolbar_ReadSingleRegister_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim Addr As String
         Dim Response As Integer
-        Response = MsgBox("Which register?", MsgBoxStyle.Question)
+        Response = Val(InputBox("Which register?"))
         Addr = CStr(Response)
 
         ReadI2CRegisters(Addr, Addr, True)

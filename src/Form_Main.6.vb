@@ -59,10 +59,10 @@ Partial Public Class Form_Main
         ' Grab the RegValue
         HexString = Utility_Functions.HexStringToBinString(Regs_Current(SelectedReg).Text)
 
-        ' A one-digit entry gives only four bits, so it is padded to eight characters. This keeps
-        ' Substring(7 - lcv) below in range for every bit.
+        ' A one-digit entry gives only four bits, so it is padded to eight characters with leading
+        ' zeros ("5" reads as 0x05). This keeps Substring(7 - lcv) below in range for every bit.
         If HexString.Length = 4 Then
-            HexString &= "0000"
+            HexString = "0000" & HexString
         End If
 
         ' Load Details
@@ -262,8 +262,9 @@ Partial Public Class Form_Main
 
         If UpdateControl Then
             ' Takes bits D2 to D0 of the control register. E.g. "01" gives "00000001" and "001",
-            ' which shows as 500kHz. A shorter bit string (empty or invalid text) is padded first.
-            Text_Reg = Utility_Functions.HexStringToBinString(Regs_Current(3).Text).PadRight(8, "0"c).Substring(5, 3)
+            ' which shows as 500kHz. A shorter bit string (one digit, empty or invalid text) is padded
+            ' with leading zeros first.
+            Text_Reg = Utility_Functions.HexStringToBinString(Regs_Current(3).Text).PadLeft(8, "0"c).Substring(5, 3)
 
             ' Write power management setting
             Status_Fsw.ForeColor = Color.Lime
@@ -295,7 +296,7 @@ Partial Public Class Form_Main
 
         If Text_FaultCh.Substring(0, 1) = "1" Then
             ' Bits D7 and D6 of the control register select the gain that is shown.
-            Status_D1D0 = Utility_Functions.HexStringToBinString(Regs_Current(3).Text).PadRight(8, "0"c).Substring(0, 2)
+            Status_D1D0 = Utility_Functions.HexStringToBinString(Regs_Current(3).Text).PadLeft(8, "0"c).Substring(0, 2)
             Select Case Status_D1D0
                 Case "00"
                     Status_Ch1.Text = "Playing @ 20dB"

@@ -122,8 +122,13 @@ Module Utility_Functions
         ' range are held at its nearest end first, so they fail the min/max tests below.
         Dim ret As Integer          ' Return value
 
-        ' Abort if no number
-        If Not IsNumeric(Input) Then Return False
+        ' Abort if no number. IsNumeric throws OverflowException for an "&H" value of more than
+        ' 16 digits, which is no number either.
+        Try
+            If Not IsNumeric(Input) Then Return False
+        Catch ex As OverflowException
+            Return False
+        End Try
 
         ' Advance to int value
         ret = CInt(Math.Min(Math.Max(CDbl(Input), Integer.MinValue), Integer.MaxValue))
@@ -171,8 +176,10 @@ Module Utility_Functions
         ' Prepend "&H" to integer string to tell VB it is hex
         text = "&H" & Input
 
-        ' E.g. "1F" becomes "&H1F" and is checked as 31 against min and max.
-        Return ValidIntegerTextEntry(text, min, max, LockToLimits)
+        ' E.g. "1F" becomes "&H1F" and is checked as 31 against min and max. A value locked to a
+        ' limit comes back in decimal, and is handed back to the caller in hex.
+        ValidHexTextEntry = ValidIntegerTextEntry(text, min, max, LockToLimits)
+        If text <> "&H" & Input Then Input = Hex(CInt(text))
 
     End Function
 

@@ -25,6 +25,10 @@ Public Class RegisterTests
         Dim Bits = From Bit In {Main.Check_D0, Main.Check_D1, Main.Check_D2, Main.Check_D3, Main.Check_D4, Main.Check_D5, Main.Check_D6, Main.Check_D7} Select Bit.Checked
         Assert.Equal({True, False, True, False, False, True, False, True}, Bits.ToArray)
         Assert.True(Main.Apply_Ctl_Changes.Enabled And Main.Cancel_Ctl_Changes.Enabled)
+
+        ' One digit reads as its low nibble
+        Main.reg3.Text = "5"
+        Assert.Equal({True, False, True, False, False, False, False, False}, Bits.ToArray)
     End Sub
 
     <Fact>
@@ -66,13 +70,16 @@ Public Class RegisterTests
     Public Sub ShortOrInvalidControlRegisterDoesNotEndTheProgram()
         Start("6C 01 00", "6C 02 80", "6C 03 42")
         Tick()
+        Main.reg3.Text = "5"
+        Tick()
+        Assert.Equal("Playing @ 20dB", Main.Status_Ch1.Text)
         Main.reg3.Text = ""
         Tick()
         Assert.Equal("Playing @ 20dB", Main.Status_Ch1.Text)
 
         Main.reg3.Text = "G1"
         Main.Button_ReadFaults.PerformClick()
-        Assert.Equal("400kHz", Main.Status_Fsw.Text)
+        Assert.Equal("500kHz", Main.Status_Fsw.Text)
         Assert.False(Main.IsDisposed)
     End Sub
 
@@ -108,6 +115,9 @@ Public Class RegisterTests
         Entry = "1F"
         Assert.True(Utility_Functions.ValidHexTextEntry(Entry, 0, 255))
         Entry = "1FF"
+        Assert.False(Utility_Functions.ValidHexTextEntry(Entry, 0, 255))
+        Assert.Equal("FF", Entry)
+        Entry = "FFFFFFFFFFFFFFFFF"
         Assert.False(Utility_Functions.ValidHexTextEntry(Entry, 0, 255))
     End Sub
 End Class
