@@ -251,9 +251,9 @@ Partial Public Class Form_Main
     '----------------------------------------------------------
     Private Sub UpdateDeviceStatus(Optional ByVal ReadDeviceStatus As Boolean = True, Optional ByVal UpdateControl As Boolean = True)
         Dim Text_Reg As String
-        Dim Text_FaultCh As String      ' stores the faulted channel number(s)
-        Dim Status_D1D0 As String       ' Temp status string storage (updated at different times)
-        Dim Status_D5D4 As String       ' Temp status string storage (updated at different times)
+        Dim Text_Status As String       ' stores the status register's bits
+        Dim Status_D7D6 As String       ' Temp status string storage (updated at different times)
+        Dim Status_D3D0 As String       ' Temp status string storage (updated at different times)
 
         ' Read device status before updating front panel displays
         If ReadDeviceStatus Then ReadI2CRegisters(1, 3, False)
@@ -286,18 +286,18 @@ Partial Public Class Form_Main
         ' Interpret device status bits and show current state of device
 
         ' Channel 1 Status -------------------------------
-        Text_FaultCh = Utility_Functions.HexStringToBinString(Regs_Current(2).Text)
+        Text_Status = Utility_Functions.HexStringToBinString(Regs_Current(2).Text)
 
         ' Bit D6 of register 2 shows Mute and bit D7 shows Playing. When both are set, Playing
         ' wins because it is written last. When neither is set, the previous text stays.
-        If Text_FaultCh.Substring(1, 1) = "1" Then
+        If Text_Status.Substring(1, 1) = "1" Then
             Status_Ch1.Text = "Mute"
         End If
 
-        If Text_FaultCh.Substring(0, 1) = "1" Then
+        If Text_Status.Substring(0, 1) = "1" Then
             ' Bits D7 and D6 of the control register select the gain that is shown.
-            Status_D1D0 = Utility_Functions.HexStringToBinString(Regs_Current(3).Text).PadLeft(8, "0"c).Substring(0, 2)
-            Select Case Status_D1D0
+            Status_D7D6 = Utility_Functions.HexStringToBinString(Regs_Current(3).Text).PadLeft(8, "0"c).Substring(0, 2)
+            Select Case Status_D7D6
                 Case "00"
                     Status_Ch1.Text = "Playing @ 20dB"
                 Case "01"
@@ -340,11 +340,11 @@ Partial Public Class Form_Main
 
         ' Interpret device status bits and show current state of device channels
         Status_Ch1.ForeColor = Color.Red
-        ' This is the low hex digit, bits D3 to D0, despite the variable name. Only values with a
-        ' single bit set are matched. Any other value keeps the earlier text, shown in red.
-        Status_D5D4 = Regs_Current(2).Text.Substring(1, 1)
+        ' The low hex digit, bits D3 to D0. Only values with a single bit set are matched. Any
+        ' other value keeps the earlier text, shown in red.
+        Status_D3D0 = Regs_Current(2).Text.Substring(1, 1)
 
-        Select Case Status_D5D4
+        Select Case Status_D3D0
             Case "4"                    ' Speaker Open
                 Status_Ch1.Text = "(Open)"
                 Status_Ch1.ForeColor = Color.LightBlue
