@@ -89,12 +89,10 @@ Partial Public Class Form_Main
         Next lcv
 
         ' Set the appropriate background to match the toolbar background
-        Dim test As Color = Toolbar.BackColor
         ' Only these three exact ARGB values pick a background. Any other colour keeps the
         ' designer's image.
-        Dim argb As Integer = test.ToArgb
         ' Select Case ('Menu Strip') toolbar Backcolor equal to one of three different standard versions
-        Select Case argb
+        Select Case Toolbar.BackColor.ToArgb
             Case -6440469   ' Light blue
                 Me.BackgroundImage = My.Resources.BlueGradient
             Case -2828614   ' Light green
@@ -397,7 +395,7 @@ Partial Public Class Form_Main
                 DevAddr = I2C_DevAddr_Slave3
         End Select
         ' Change the label on the screen to match the toolbar
-        LabelDevStatus.Text = "Device Status - " + sender.name.ToString.Substring(5, sender.name.ToString.Length - 5)
+        LabelDevStatus.Text = "Device Status - " + sender.name.Substring(5)
 
         ' Re/read the values from the registers in the new device now
         ReadI2CRegisters(0, 4)
@@ -587,17 +585,15 @@ Partial Public Class Form_Main
     End Sub
 
     Private Sub Toolbar_ReadSingleRegister_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim Addr As String
         Dim Response As Integer
         Response = Val(InputBox("Which register?"))
-        Addr = CStr(Response)
 
-        ReadI2CRegisters(Addr, Addr, True)
+        ReadI2CRegisters(Response, Response, True)
     End Sub
 
     Private Sub Toolbar_PollRate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tool_PollRate.Click
         Form_Dialog.Dialog_Label.Text = "Enter Poll Rate (mS)"
-        Form_Dialog.Dialog_TextBox.Text = CInt(Timer_Status.Interval)
+        Form_Dialog.Dialog_TextBox.Text = CStr(Timer_Status.Interval)
         Form_Dialog.Dialog_TextBox.Select()
         If Form_Dialog.ShowDialog = Windows.Forms.DialogResult.OK Then  ' If OK is selected, this allocates both Text and Result in the same code block
             ' On rejection the interval and the menu text both stay as they were.
@@ -639,7 +635,7 @@ Partial Public Class Form_Main
     Private Function ValidateControlRegister(ByVal sender As Object, ByVal e As System.EventArgs) As Boolean
 
         ' Force the next selected object to be a valid value
-        If (Initialized = True) And (sender.text.ToString.length = 2) Then
+        If (Initialized = True) And (sender.text.length = 2) Then
             If StringIsHex(CStr(sender.text)) Then
                 Return True                             ' Indicate its ok to write to the device, takes care of the 8 bit value
             End If
@@ -657,7 +653,7 @@ Partial Public Class Form_Main
         If (Initialized = True) And StringIsHex(CStr(sender.text)) Then
             ExampleEventArg = New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 1)
             RegisterOverview_MouseClick(sender, ExampleEventArg)
-            If sender.text.ToString.length = 2 Then
+            If sender.text.length = 2 Then
                 ControlRegisterOverview_Leave(sender, e)
             Else
                 Apply_Ctl_Changes.Enabled = False

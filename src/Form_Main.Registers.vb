@@ -24,9 +24,9 @@ Partial Public Class Form_Main
         If sender.name.length < 6 Then
             ' Box names such as reg3 are under six characters and carry the number from index 3.
             ' Label names such as lbl_reg3 carry it from index 7.
-            SelectedReg = Val(sender.name.ToString.Substring(3))
+            SelectedReg = Val(sender.name.Substring(3))
         Else
-            SelectedReg = Val(sender.name.ToString.Substring(7))
+            SelectedReg = Val(sender.name.Substring(7))
         End If
 
         ' Grab Register Type Text (from Datasheet)
