@@ -60,7 +60,7 @@ Partial Public Class Form_Main
         DeviceCompileOption()
 
         ' Form arrays setup
-        Regs_Current = ControlArray(Panel_RegOverview, "reg", 4, 0)
+        Regs_Current = ControlArray(Panel_RegOverview, "reg", NumRegisters, 0)
         Reg_Detail = ControlArray(Panel_RegDetail, "Check_D", 8, 0)
 
         ' Call USB Initialization to the USBtoI2C Interface
@@ -241,7 +241,7 @@ Partial Public Class Form_Main
         If USB_Connected = False Then       ' Check to see if a board is connected, quickly fail I2C calls
             Return False
         End If
-        Result = myUSBtoI2C.ReadIICData(DevAddr, SubAddr, 1, I2C_Data) ' Hardware specific call embedded here for hard addressing of data to slave
+        Result = myUSBtoI2C.ReadIICData(DevAddr, SubAddr, OneByte, I2C_Data) ' Hardware specific call embedded here for hard addressing of data to slave
 
         ' GUI I2C Configuration Context Sensitive Updates
         If Result = "success" Then
@@ -271,7 +271,7 @@ Partial Public Class Form_Main
         I2C_Data(0) = Value
 
         Dim Result As String
-        Result = myUSBtoI2C.WriteIICData(DevAddr, SubAddr, 1, I2C_Data)      ' Hardware specific call embedded here for hard addressing of data to slave
+        Result = myUSBtoI2C.WriteIICData(DevAddr, SubAddr, OneByte, I2C_Data)      ' Hardware specific call embedded here for hard addressing of data to slave
 
         ' A write whose comment is exactly "' Device Reset" counts as succeeded whatever the
         ' adapter returns. It then turns the I2C dot green, logs the write and sets I2C_Functional
